@@ -46,6 +46,45 @@ Partial Public Class Form1
         MessageBox.Show("Name Not Valid.  Please enter a valid name")
         Close()
     End Sub
+    ''' <summary>
+    ''' Asks the operator for a name. An empty answer or Cancel leaves Name as it was.
+    ''' </summary>
+    Private Sub getTesterName(ByRef Name As String)
+        Dim Answer As String = InputBox("Enter your name", "Tester Name")
+        If Answer <> "" Then Name = Answer
+    End Sub
+
+    ''' <summary>
+    ''' One log per unit, in the Logs folder beside the program, under the same names on every run.
+    ''' </summary>
+    Private Sub GetFilePath()
+        Dim Folder As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Logs")
+        Directory.CreateDirectory(Folder)
+        PATH1 = Path.Combine(Folder, "Unit1.txt")
+        PATH2 = Path.Combine(Folder, "Unit2.txt")
+        PATH3 = Path.Combine(Folder, "Unit3.txt")
+        PATH4 = Path.Combine(Folder, "Unit4.txt")
+        PATH5 = Path.Combine(Folder, "Unit5.txt")
+        PATH6 = Path.Combine(Folder, "Unit6.txt")
+        PATH7 = Path.Combine(Folder, "Unit7.txt")
+        PATH8 = Path.Combine(Folder, "Unit8.txt")
+        PATH9 = Path.Combine(Folder, "Unit9.txt")
+        PATH10 = Path.Combine(Folder, "Unit10.txt")
+        PATH11 = Path.Combine(Folder, "Unit11.txt")
+        PATH12 = Path.Combine(Folder, "Unit12.txt")
+        PATH13 = Path.Combine(Folder, "Unit13.txt")
+        PATH14 = Path.Combine(Folder, "Unit14.txt")
+        PATH15 = Path.Combine(Folder, "Unit15.txt")
+        PATH16 = Path.Combine(Folder, "Unit16.txt")
+        PATH17 = Path.Combine(Folder, "Unit17.txt")
+        PATH18 = Path.Combine(Folder, "Unit18.txt")
+        PATH19 = Path.Combine(Folder, "Unit19.txt")
+        PATH20 = Path.Combine(Folder, "Unit20.txt")
+        PATH21 = Path.Combine(Folder, "Unit21.txt")
+        PATH22 = Path.Combine(Folder, "Unit22.txt")
+        PATH23 = Path.Combine(Folder, "Unit23.txt")
+        PATH24 = Path.Combine(Folder, "Unit24.txt")
+    End Sub
 
     Private Sub ButtonStartTest_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonStartTest.Click
         ' A new Thread is a foreground thread by default. The process stays alive until

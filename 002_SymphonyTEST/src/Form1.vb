@@ -56,6 +56,67 @@ Partial Public Class Form1
     ''' </summary>
     Private txMessage(10) As Integer
 
+    Private PowerMEAS1 As Single = 0
+    Private FrequencyMEAS1 As Single = 0
+    Private PhaseVoltage1 As Single = 0
+    Private dummy As Integer
+
+    ''' <summary>
+    ''' Indicator colours that UpdateGUI paints onto Button1 to Button24; DimGray is unlit.
+    ''' </summary>
+    Private Color_Change1 As Color = Color.DimGray
+    Private Color_Change2 As Color = Color.DimGray
+    Private Color_Change3 As Color = Color.DimGray
+    Private Color_Change4 As Color = Color.DimGray
+    Private Color_Change5 As Color = Color.DimGray
+    Private Color_Change6 As Color = Color.DimGray
+    Private Color_Change7 As Color = Color.DimGray
+    Private Color_Change8 As Color = Color.DimGray
+    Private Color_Change9 As Color = Color.DimGray
+    Private Color_Change10 As Color = Color.DimGray
+    Private Color_Change11 As Color = Color.DimGray
+    Private Color_Change12 As Color = Color.DimGray
+    Private Color_Change13 As Color = Color.DimGray
+    Private Color_Change14 As Color = Color.DimGray
+    Private Color_Change15 As Color = Color.DimGray
+    Private Color_Change16 As Color = Color.DimGray
+    Private Color_Change17 As Color = Color.DimGray
+    Private Color_Change18 As Color = Color.DimGray
+    Private Color_Change19 As Color = Color.DimGray
+    Private Color_Change20 As Color = Color.DimGray
+    Private Color_Change21 As Color = Color.DimGray
+    Private Color_Change22 As Color = Color.DimGray
+    Private Color_Change23 As Color = Color.DimGray
+    Private Color_Change24 As Color = Color.DimGray
+
+    ''' <summary>
+    ''' The 24 unit logs, set by GetFilePath.
+    ''' </summary>
+    Private PATH1 As String
+    Private PATH2 As String
+    Private PATH3 As String
+    Private PATH4 As String
+    Private PATH5 As String
+    Private PATH6 As String
+    Private PATH7 As String
+    Private PATH8 As String
+    Private PATH9 As String
+    Private PATH10 As String
+    Private PATH11 As String
+    Private PATH12 As String
+    Private PATH13 As String
+    Private PATH14 As String
+    Private PATH15 As String
+    Private PATH16 As String
+    Private PATH17 As String
+    Private PATH18 As String
+    Private PATH19 As String
+    Private PATH20 As String
+    Private PATH21 As String
+    Private PATH22 As String
+    Private PATH23 As String
+    Private PATH24 As String
+
     Public Sub New()
         InitializeComponent()
     End Sub
