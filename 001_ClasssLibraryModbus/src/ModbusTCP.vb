@@ -24,7 +24,7 @@ Public Class ModbusTCP
         WriteDataByteHigh = 10
         WriteDataByteLow = 11
 
-        ExceptionByte = 10
+        ExceptionByte = 8
 
     End Enum
 
