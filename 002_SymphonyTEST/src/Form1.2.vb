@@ -17,6 +17,27 @@ Partial Public Class Form1
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
+        ListPorts()
+
+        ' TesterName is written into every log header, so it is checked here before a test can
+        ' run.
+        getTesterName(TesterName)
+        ' A name equal to "default" is treated as not valid. The operator is told, and the form
+        ' closes.
+        If TesterName = "default" Then
+            ButtonStartTest.Show()
+            closeFORM()
+        End If
+
+    End Sub
+
+    Private Sub Button25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button25.Click
+        ListPorts()
+    End Sub
+
+    Private Sub ListPorts()
+
+        ComboBox1.Items.Clear()
         ' GetPortNames gives no guaranteed order and may return an empty array when no port
         ' exists.
         Dim serialPorts As String() = SerialPort.GetPortNames()
@@ -28,16 +49,6 @@ Partial Public Class Form1
         ' left with nothing selected.
         If ComboBox1.Items.Count > 0 Then
             ComboBox1.SelectedIndex = 0
-        End If
-
-        ' TesterName is written into every log header, so it is checked here before a test can
-        ' run.
-        getTesterName(TesterName)
-        ' A name equal to "default" is treated as not valid. The operator is told, and the form
-        ' closes.
-        If TesterName = "default" Then
-            ButtonStartTest.Show()
-            closeFORM()
         End If
 
     End Sub
@@ -91,7 +102,34 @@ Partial Public Class Form1
         ' BackgroundProcess returns, so the logs are still closed if the form is closed mid-run.
         ' The UI stays responsive because the sleeps happen here and not on the UI thread.
         Dim thread As New Thread(AddressOf BackgroundProcess)
+        testStatus = True
         thread.Start()
+    End Sub
+
+    ''' <summary>
+    ''' BackgroundProcess lights no further unit and ends its pass, closing the logs as usual.
+    ''' </summary>
+    Private Sub ButtonStopTest_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonStopTest.Click
+        testStatus = False
+    End Sub
+
+    ''' <summary>
+    ''' Sends SEND STRING as a line to the chosen port and shows the line the unit answers within a
+    ''' second. Blank DATA BITS or Rx Buffer Size keep SerialPort's defaults.
+    ''' </summary>
+    Private Sub Button26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button26.Click
+        Try
+            Using Port As New SerialPort(ComboBox1.Text)
+                If TextBox123.Text <> "" Then Port.DataBits = TextBox123.Text
+                If TextBox128.Text <> "" Then Port.ReadBufferSize = TextBox128.Text
+                Port.ReadTimeout = 1000
+                Port.Open()
+                Port.WriteLine(TextBox127.Text)
+                TextBox3.Text = Port.ReadLine()
+            End Using
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
     End Sub
 
     Private Sub BackgroundProcess()
@@ -286,7 +324,7 @@ Partial Public Class Form1
 
             ' Each box is read when its station is reached, not once at the start. Ticking or
             ' unticking during a run takes effect on the next pass.
-            If CheckBox1.Checked = False Then
+            If CheckBox1.Checked = False Or testStatus = False Then
                 dummy = 1
             Else
                 ' Stations are lit one at a time in order 1 to 24, so at most one indicator is
@@ -297,7 +335,7 @@ Partial Public Class Form1
                 Color_Change1 = Color.DimGray
                 UpdateGUI()
             End If
-            If CheckBox2.Checked = False Then
+            If CheckBox2.Checked = False Or testStatus = False Then
                 dummy = 2
             Else
                 Color_Change2 = Color.LawnGreen
@@ -307,7 +345,7 @@ Partial Public Class Form1
                 UpdateGUI()
             End If
 
-            If CheckBox3.Checked = False Then
+            If CheckBox3.Checked = False Or testStatus = False Then
                 dummy = 3
             Else
                 Color_Change3 = Color.LawnGreen
@@ -316,7 +354,7 @@ Partial Public Class Form1
                 Color_Change3 = Color.DimGray
                 UpdateGUI()
             End If
-            If CheckBox4.Checked = False Then
+            If CheckBox4.Checked = False Or testStatus = False Then
                 dummy = 4
             Else
                 Color_Change4 = Color.LawnGreen
@@ -325,7 +363,7 @@ Partial Public Class Form1
                 Color_Change4 = Color.DimGray
                 UpdateGUI()
             End If
-            If CheckBox5.Checked = False Then
+            If CheckBox5.Checked = False Or testStatus = False Then
                 dummy = 5
             Else
                 Color_Change5 = Color.LawnGreen
@@ -334,7 +372,7 @@ Partial Public Class Form1
                 Color_Change5 = Color.DimGray
                 UpdateGUI()
             End If
-            If CheckBox6.Checked = False Then
+            If CheckBox6.Checked = False Or testStatus = False Then
                 dummy = 6
             Else
                 Color_Change6 = Color.LawnGreen
@@ -343,7 +381,7 @@ Partial Public Class Form1
                 Color_Change6 = Color.DimGray
                 UpdateGUI()
             End If
-            If CheckBox7.Checked = False Then
+            If CheckBox7.Checked = False Or testStatus = False Then
                 dummy = 7
             Else
                 Color_Change7 = Color.LawnGreen
@@ -352,7 +390,7 @@ Partial Public Class Form1
                 Color_Change7 = Color.DimGray
                 UpdateGUI()
             End If
-            If CheckBox8.Checked = False Then
+            If CheckBox8.Checked = False Or testStatus = False Then
                 dummy = 8
             Else
                 Color_Change8 = Color.LawnGreen
@@ -361,7 +399,7 @@ Partial Public Class Form1
                 Color_Change8 = Color.DimGray
                 UpdateGUI()
             End If
-            If CheckBox9.Checked = False Then
+            If CheckBox9.Checked = False Or testStatus = False Then
                 dummy = 9
             Else
                 Color_Change9 = Color.LawnGreen
@@ -370,7 +408,7 @@ Partial Public Class Form1
                 Color_Change9 = Color.DimGray
                 UpdateGUI()
             End If
-            If CheckBox10.Checked = False Then
+            If CheckBox10.Checked = False Or testStatus = False Then
                 dummy = 10
             Else
                 Color_Change10 = Color.LawnGreen
@@ -379,7 +417,7 @@ Partial Public Class Form1
                 Color_Change10 = Color.DimGray
                 UpdateGUI()
             End If
-            If CheckBox11.Checked = False Then
+            If CheckBox11.Checked = False Or testStatus = False Then
                 dummy = 11
             Else
                 Color_Change11 = Color.LawnGreen
@@ -388,7 +426,7 @@ Partial Public Class Form1
                 Color_Change11 = Color.DimGray
                 UpdateGUI()
             End If
-            If CheckBox12.Checked = False Then
+            If CheckBox12.Checked = False Or testStatus = False Then
                 dummy = 12
             Else
                 Color_Change12 = Color.LawnGreen
@@ -397,7 +435,7 @@ Partial Public Class Form1
                 Color_Change12 = Color.DimGray
                 UpdateGUI()
             End If
-            If CheckBox13.Checked = False Then
+            If CheckBox13.Checked = False Or testStatus = False Then
                 dummy = 13
             Else
                 Color_Change13 = Color.LawnGreen
@@ -406,7 +444,7 @@ Partial Public Class Form1
                 Color_Change13 = Color.DimGray
                 UpdateGUI()
             End If
-            If CheckBox14.Checked = False Then
+            If CheckBox14.Checked = False Or testStatus = False Then
                 dummy = 14
             Else
                 Color_Change14 = Color.LawnGreen
@@ -415,7 +453,7 @@ Partial Public Class Form1
                 Color_Change14 = Color.DimGray
                 UpdateGUI()
             End If
-            If CheckBox15.Checked = False Then
+            If CheckBox15.Checked = False Or testStatus = False Then
                 dummy = 15
             Else
                 Color_Change15 = Color.LawnGreen
@@ -424,7 +462,7 @@ Partial Public Class Form1
                 Color_Change15 = Color.DimGray
                 UpdateGUI()
             End If
-            If CheckBox16.Checked = False Then
+            If CheckBox16.Checked = False Or testStatus = False Then
                 dummy = 16
             Else
                 Color_Change16 = Color.LawnGreen
@@ -433,7 +471,7 @@ Partial Public Class Form1
                 Color_Change16 = Color.DimGray
                 UpdateGUI()
             End If
-            If CheckBox17.Checked = False Then
+            If CheckBox17.Checked = False Or testStatus = False Then
                 dummy = 17
             Else
                 Color_Change17 = Color.LawnGreen
@@ -442,7 +480,7 @@ Partial Public Class Form1
                 Color_Change17 = Color.DimGray
                 UpdateGUI()
             End If
-            If CheckBox18.Checked = False Then
+            If CheckBox18.Checked = False Or testStatus = False Then
                 dummy = 18
             Else
                 Color_Change18 = Color.LawnGreen
@@ -451,7 +489,7 @@ Partial Public Class Form1
                 Color_Change18 = Color.DimGray
                 UpdateGUI()
             End If
-            If CheckBox19.Checked = False Then
+            If CheckBox19.Checked = False Or testStatus = False Then
                 dummy = 19
             Else
                 Color_Change19 = Color.LawnGreen
@@ -460,7 +498,7 @@ Partial Public Class Form1
                 Color_Change19 = Color.DimGray
                 UpdateGUI()
             End If
-            If CheckBox20.Checked = False Then
+            If CheckBox20.Checked = False Or testStatus = False Then
                 dummy = 20
             Else
                 Color_Change20 = Color.LawnGreen
@@ -469,7 +507,7 @@ Partial Public Class Form1
                 Color_Change20 = Color.DimGray
                 UpdateGUI()
             End If
-            If CheckBox21.Checked = False Then
+            If CheckBox21.Checked = False Or testStatus = False Then
                 dummy = 21
             Else
                 Color_Change21 = Color.LawnGreen
@@ -478,7 +516,7 @@ Partial Public Class Form1
                 Color_Change21 = Color.DimGray
                 UpdateGUI()
             End If
-            If CheckBox22.Checked = False Then
+            If CheckBox22.Checked = False Or testStatus = False Then
                 dummy = 22
             Else
                 Color_Change22 = Color.LawnGreen
@@ -487,7 +525,7 @@ Partial Public Class Form1
                 Color_Change22 = Color.DimGray
                 UpdateGUI()
             End If
-            If CheckBox23.Checked = False Then
+            If CheckBox23.Checked = False Or testStatus = False Then
                 dummy = 23
             Else
                 Color_Change23 = Color.LawnGreen
@@ -496,7 +534,7 @@ Partial Public Class Form1
                 Color_Change23 = Color.DimGray
                 UpdateGUI()
             End If
-            If CheckBox24.Checked = False Then
+            If CheckBox24.Checked = False Or testStatus = False Then
                 dummy = 24
             Else
                 Color_Change24 = Color.LawnGreen
@@ -505,6 +543,7 @@ Partial Public Class Form1
                 Color_Change24 = Color.DimGray
                 UpdateGUI()
             End If
+            If testStatus = False Then Exit For
             ' Holds the last indicator's grey state for 500 ms before the next pass starts again
             ' at station 1.
             Thread.Sleep(500)
