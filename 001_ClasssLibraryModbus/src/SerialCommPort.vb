@@ -10,8 +10,6 @@ Public Class SerialCommPort
         None = System.IO.Ports.Parity.None
         Odd = System.IO.Ports.Parity.Odd
         Even = System.IO.Ports.Parity.Even
-        Mark = System.IO.Ports.Parity.Mark
-        Space = System.IO.Ports.Parity.Space
     End Enum
 
     Enum DataStopBit
@@ -26,7 +24,7 @@ Public Class SerialCommPort
     Private _DataBit As Integer = 8
     Private _Parity As DataParity = DataParity.None
     Private _StopBit As DataStopBit = DataStopBit.One
-    Private _InputStream(0) As Byte
+    Private _InputStream() As Byte
     Private _SerialCommPortError As String = ""
 
     'Properties
@@ -133,7 +131,7 @@ Public Class SerialCommPort
 
     Sub Close()
 
-        If _SerialPort IsNot Nothing Then _SerialPort.Close()
+        _SerialPort.Close()
 
     End Sub
 
