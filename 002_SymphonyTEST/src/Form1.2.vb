@@ -103,6 +103,31 @@ Partial Public Class Form1
         ' The UI stays responsive because the sleeps happen here and not on the UI thread.
         Dim thread As New Thread(AddressOf BackgroundProcess)
         testStatus = True
+        ' Each unit's Serial # box is read here, on the form's thread, for its log header.
+        serialNumber1 = TextBox5.Text
+        serialNumber2 = TextBox8.Text
+        serialNumber3 = TextBox13.Text
+        serialNumber4 = TextBox18.Text
+        serialNumber5 = TextBox38.Text
+        serialNumber6 = TextBox33.Text
+        serialNumber7 = TextBox28.Text
+        serialNumber8 = TextBox23.Text
+        serialNumber9 = TextBox58.Text
+        serialNumber10 = TextBox53.Text
+        serialNumber11 = TextBox48.Text
+        serialNumber12 = TextBox43.Text
+        serialNumber13 = TextBox78.Text
+        serialNumber14 = TextBox73.Text
+        serialNumber15 = TextBox68.Text
+        serialNumber16 = TextBox63.Text
+        serialNumber17 = TextBox98.Text
+        serialNumber18 = TextBox93.Text
+        serialNumber19 = TextBox88.Text
+        serialNumber20 = TextBox83.Text
+        serialNumber21 = TextBox118.Text
+        serialNumber22 = TextBox113.Text
+        serialNumber23 = TextBox108.Text
+        serialNumber24 = TextBox103.Text
         thread.Start()
     End Sub
 

@@ -33,6 +33,8 @@ Public Class Form1Tests
     Public Sub StartTestWritesEveryLogAndLightsOnlyCheckedUnits()
         Form.CheckBox1.Checked = True
         Form.CheckBox2.Checked = True
+        Form.TextBox5.Text = "SN-0001"
+        Form.TextBox103.Text = "SN-0024"
         Click(Form.ButtonStartTest)
         Assert.True(WaitFor(AddressOf LogsClosed, 20))
 
@@ -41,7 +43,7 @@ Public Class Form1Tests
             Dim Lines As String() = ReadLog(i).Split({Environment.NewLine}, StringSplitOptions.None)
             Assert.Equal("Tested By:default", Lines(0))
             Assert.StartsWith("Test Date:", Lines(1))
-            Assert.Equal("Serial Number:default", Lines(2))
+            Assert.Equal("Serial Number:" & If(i = 1, "SN-0001", If(i = 24, "SN-0024", "")), Lines(2))
             Assert.Equal("", Lines(3))
             Assert.Equal("Time(Min)" & vbTab & "Temp.(C)" & vbTab & "Drain Voltage" & vbTab & "Drain Current" & vbTab & "Power(dB)", Lines(4))
         Next
