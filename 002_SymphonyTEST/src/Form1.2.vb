@@ -98,6 +98,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub ButtonStartTest_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonStartTest.Click
+        ' A run still in progress holds the 24 logs open, so Start does nothing until it has ended.
+        If testThread IsNot Nothing AndAlso testThread.IsAlive Then Exit Sub
         ' A new Thread is a foreground thread by default. The process stays alive until
         ' BackgroundProcess returns, so the logs are still closed if the form is closed mid-run.
         ' The UI stays responsive because the sleeps happen here and not on the UI thread.
@@ -128,6 +130,7 @@ Partial Public Class Form1
         serialNumber22 = TextBox113.Text
         serialNumber23 = TextBox108.Text
         serialNumber24 = TextBox103.Text
+        testThread = thread
         thread.Start()
     End Sub
 
@@ -683,7 +686,12 @@ Partial Public Class Form1
         ' this from its own thread, so that call is re-posted here and the original call returns
         ' without doing the work twice.
         If Me.InvokeRequired Then
-            Me.Invoke(New System.Windows.Forms.MethodInvoker(AddressOf UpdateGUI))
+            Try
+                Me.Invoke(New System.Windows.Forms.MethodInvoker(AddressOf UpdateGUI))
+            Catch ex As InvalidOperationException
+                ' The form was closed mid-run: there is nothing left to paint, and the run goes on
+                ' to close its logs.
+            End Try
             Exit Sub
         End If
         ' All 24 buttons are repainted from the shared Color_Change fields on every call. Changing

@@ -10,6 +10,10 @@ Partial Public Class Form1
     Private OscopeSuccess As Boolean = False
     Private testStatus As Boolean = True
     ''' <summary>
+    ''' The thread of the last run that Start Test began.
+    ''' </summary>
+    Private testThread As System.Threading.Thread
+    ''' <summary>
     ''' Each of the 24 slots holds "default" until a serial number is stored in it.
     ''' </summary>
     Private serialNumber1 As String = "default"

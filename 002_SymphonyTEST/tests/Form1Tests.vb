@@ -36,6 +36,8 @@ Public Class Form1Tests
         Form.TextBox5.Text = "SN-0001"
         Form.TextBox103.Text = "SN-0024"
         Click(Form.ButtonStartTest)
+        ' A second Start during the run does nothing.
+        Click(Form.ButtonStartTest)
         Assert.True(WaitFor(AddressOf LogsClosed, 20))
 
         Assert.Equal(24, Directory.GetFiles(LogFolder).Length)
@@ -66,6 +68,15 @@ Public Class Form1Tests
         Assert.True(WaitFor(Function() Lit.Contains(1), 5))
         Click(Form.ButtonStopTest)
         Assert.True(WaitFor(AddressOf LogsClosed, 2))
+    End Sub
+
+    <Fact>
+    Public Sub ClosingTheFormMidRunStillClosesTheLogs()
+        Form.CheckBox1.Checked = True
+        Click(Form.ButtonStartTest)
+        Assert.True(WaitFor(Function() Lit.Contains(1), 5))
+        Form.Dispose()
+        Assert.True(WaitFor(AddressOf LogsClosed, 10))
     End Sub
 
     <Fact>
