@@ -25,9 +25,10 @@ Module DLP_Main_Module
 
         'Assign space in TempString that is large enough to hold return serial number.
         TempString = Space(16)
-        ' DeviceIndex is module-level and is read here before this routine assigns it. This query
-        ' uses 0 on first run and afterwards the index left by the previous DLPInitialize1 or
-        ' DLPInitialize2 call. The 16-character buffer must hold the serial number plus its null
+        ' Index 2 is fixed here, so the serial number and the description below come from the
+        ' same device.
+        DeviceIndex = 2
+        ' The 16-character buffer must hold the serial number plus its null
         ' terminator. The text is cut at the first Chr(0): "AB12" & Chr(0) & padding gives InStr 5
         ' and keeps 4 characters, "AB12". If no Chr(0) is present, InStr returns 0 and Left$ gets
         ' -1, which raises ArgumentException.
@@ -49,8 +50,6 @@ Module DLP_Main_Module
         'Revenant counts of Serial Number may be displayed. FT_GetDeviceString loads
         'TempString with data, overwriting any existing data for itself and length, required.
         TempString = Space(64)
-        ' Index 2 is fixed here and stays in DeviceIndex after return.
-        DeviceIndex = 2
         FT_Status = FT_GetDeviceString(DeviceIndex, TempString, &H40000002)
         If FT_Status <> FT_OK Then
             Exit Sub
@@ -73,12 +72,14 @@ Module DLP_Main_Module
         If FT_Status <> FT_OK Then
             MsgBox("Failed to Reset device.")
             MessageBox.Show(FT_Status)
+            FT_Close(FT_Handle)
             Exit Sub
         End If
         '*** Set Baud Rate ***
         FT_Status = FT_SetBaudRate(FT_Handle, 115200)
         If FT_Status <> FT_OK Then
             MsgBox("Failed to set baud rate.")
+            FT_Close(FT_Handle)
             Exit Sub
         End If
 
@@ -86,6 +87,7 @@ Module DLP_Main_Module
         FT_Status = FT_SetDataCharacteristics(FT_Handle, FT_BITS_8, FT_STOP_BITS_1, FT_PARITY_NONE)
         If FT_Status <> FT_OK Then
             MsgBox("Failed to set parameters.")
+            FT_Close(FT_Handle)
             Exit Sub
         End If
 
@@ -93,6 +95,7 @@ Module DLP_Main_Module
         FT_Status = FT_SetFlowControl(FT_Handle, FT_FLOW_RTS_CTS, 0, 0)
         If FT_Status <> FT_OK Then
             MsgBox("Failed to set flow control.")
+            FT_Close(FT_Handle)
             Exit Sub
         End If
 
@@ -100,6 +103,7 @@ Module DLP_Main_Module
         FT_Status = FT_SetRts(FT_Handle)
         If FT_Status <> FT_OK Then
             MsgBox("Failed to set RTS.")
+            FT_Close(FT_Handle)
             Exit Sub
         End If
 
@@ -107,6 +111,7 @@ Module DLP_Main_Module
         FT_Status = FT_SetDtr(FT_Handle)
         If FT_Status <> FT_OK Then
             MsgBox("Failed to set DTR.")
+            FT_Close(FT_Handle)
             Exit Sub
         End If
         '*** Close the port ***
@@ -114,8 +119,8 @@ Module DLP_Main_Module
         DLPSuccess = True
     End Sub
     ''' <summary>
-    ''' Same sequence as DLPInitialize1 except the description is read from index 3, which is left
-    ''' in DeviceIndex for the next call.
+    ''' Same sequence as DLPInitialize1 except the serial number and description are read from
+    ''' index 3.
     ''' </summary>
     Sub DLPInitialize2(ByRef DLPSuccess As Boolean)
 
@@ -128,6 +133,7 @@ Module DLP_Main_Module
 
         'Assign space in TempString that is large enough to hold return serial number.
         TempString = Space(16)
+        DeviceIndex = 3
         FT_Status = FT_GetDeviceString(DeviceIndex, TempString, &H40000001)
         If FT_Status <> FT_OK Then
             Exit Sub
@@ -146,7 +152,6 @@ Module DLP_Main_Module
         'Revenant counts of Serial Number may be displayed. FT_GetDeviceString loads
         'TempString with data, overwriting any existing data for itself and length, required.
         TempString = Space(64)
-        DeviceIndex = 3
         FT_Status = FT_GetDeviceString(DeviceIndex, TempString, &H40000002)
         If FT_Status <> FT_OK Then
             Exit Sub
@@ -166,12 +171,14 @@ Module DLP_Main_Module
         If FT_Status <> FT_OK Then
             MsgBox("Failed to Reset device.")
             MessageBox.Show(FT_Status)
+            FT_Close(FT_Handle)
             Exit Sub
         End If
         '*** Set Baud Rate ***
         FT_Status = FT_SetBaudRate(FT_Handle, 115200)
         If FT_Status <> FT_OK Then
             MsgBox("Failed to set baud rate.")
+            FT_Close(FT_Handle)
             Exit Sub
         End If
 
@@ -179,6 +186,7 @@ Module DLP_Main_Module
         FT_Status = FT_SetDataCharacteristics(FT_Handle, FT_BITS_8, FT_STOP_BITS_1, FT_PARITY_NONE)
         If FT_Status <> FT_OK Then
             MsgBox("Failed to set parameters.")
+            FT_Close(FT_Handle)
             Exit Sub
         End If
 
@@ -186,6 +194,7 @@ Module DLP_Main_Module
         FT_Status = FT_SetFlowControl(FT_Handle, FT_FLOW_RTS_CTS, 0, 0)
         If FT_Status <> FT_OK Then
             MsgBox("Failed to set flow control.")
+            FT_Close(FT_Handle)
             Exit Sub
         End If
 
@@ -193,6 +202,7 @@ Module DLP_Main_Module
         FT_Status = FT_SetRts(FT_Handle)
         If FT_Status <> FT_OK Then
             MsgBox("Failed to set RTS.")
+            FT_Close(FT_Handle)
             Exit Sub
         End If
 
@@ -200,6 +210,7 @@ Module DLP_Main_Module
         FT_Status = FT_SetDtr(FT_Handle)
         If FT_Status <> FT_OK Then
             MsgBox("Failed to set DTR.")
+            FT_Close(FT_Handle)
             Exit Sub
         End If
         '*** Close the port ***

@@ -40,7 +40,7 @@ Module DMM_Main_Module
             Exit Sub
         End If
 
-        StringOutput = "RST"
+        StringOutput = "*RST"
         Call send(Address, StringOutput, iberr)
 
         If iberr Then
@@ -96,7 +96,7 @@ Module DMM_Main_Module
     End Sub
 
     ''' <summary>
-    ''' Same sequence as PhaseVoltageMeasure but configured with range 10.0 and resolution 0.1.
+    ''' Same sequence as PhaseVoltageMeasure, range 30.0 and resolution 0.1, for the 12 V supply.
     ''' </summary>
     Sub Measure12V(ByRef DMMReturnVoltage As Single)
         ' This example parses strings and numbers from the instruments
@@ -130,7 +130,7 @@ Module DMM_Main_Module
             Exit Sub
         End If
 
-        StringOutput = "RST"
+        StringOutput = "*RST"
         Call send(Address, StringOutput, iberr)
 
         If iberr Then
@@ -138,7 +138,7 @@ Module DMM_Main_Module
             Exit Sub
         End If
 
-        StringOutput = "CONFIGURE:VOLTAGE:DC 10.0, 0.1"
+        StringOutput = "CONFIGURE:VOLTAGE:DC 30.0, 0.1"
 
         Call send(Address, StringOutput, iberr)
 
