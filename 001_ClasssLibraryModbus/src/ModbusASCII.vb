@@ -154,10 +154,11 @@ Public Class ModbusASCII
 
         'The procedures in this sub are described in detail in documentation!!!!!!!!
 
-        Dim RawPacketLen As Byte 'Length of Modbus message (excluding STX delimiter, CR LF delimiters, & parity bytes)
+        Dim RawPacketLen As Integer 'Length of Modbus message (excluding STX delimiter, CR LF delimiters, & parity bytes)
         Dim RawPacket() As Byte 'Array to store Modbus message (excluding STX delimiter, CR LF delimiters, & parity bytes)
         Dim ByteCount As Integer = 0 'Number of bytes of Modbus readable message to be converted to ASCII bytes
         Dim Counter1 As Integer 'Counter
+        Dim DataBytes As Integer 'Number of data bytes in a multiple write: 2 a register, 1 for each 8 coils
 
         'Define length of Modbus message (excluding STX delimiter, CR LF delimiters, & parity bytes)
         Select Case _CommandType
@@ -180,12 +181,12 @@ Public Class ModbusASCII
             Case ModbusCommands.ForceMultipleCoils, ModbusCommands.PresetMultipleRegister
 
                 ' The binary frame is address, function, register (2), quantity (2), byte count,
-                ' 2N data bytes and the LRC, so 8 + 2N bytes. ASCII doubles that and adds ':', CR
-                ' and LF, giving 19 + 4N characters and an upper bound of 18 + 4N. Example N = 2:
-                ' 12 bytes and 27 characters. RawPacketLen is a Byte, so _RegisterQuanity above 59
-                ' does not fit.
-                RawPacketLen = 18 + (4 * _RegisterQuanity)
-                ReDim RawPacket(7 + (2 * _RegisterQuanity))
+                ' D data bytes and the LRC, so 8 + D bytes. ASCII doubles that and adds ':', CR
+                ' and LF, giving 19 + 2D characters and an upper bound of 18 + 2D. Example, two
+                ' registers (D = 4): 12 bytes and 27 characters.
+                DataBytes = If(_CommandType = ModbusCommands.ForceMultipleCoils, (_RegisterQuanity + 7) \ 8, 2 * _RegisterQuanity)
+                RawPacketLen = 18 + (2 * DataBytes)
+                ReDim RawPacket(7 + DataBytes)
 
         End Select
 
@@ -233,10 +234,17 @@ Public Class ModbusASCII
                 RawPacket(3) = System.Convert.ToByte(_Register - ((_Register \ 256) * 256))
                 RawPacket(4) = System.Convert.ToByte(_RegisterQuanity \ 256)
                 RawPacket(5) = System.Convert.ToByte(_RegisterQuanity - ((_RegisterQuanity \ 256) * 256))
-                RawPacket(6) = System.Convert.ToByte(_RegisterQuanity * 2)
+                RawPacket(6) = System.Convert.ToByte(DataBytes)
 
                 Dim negative As Boolean
                 For Counter1 = 0 To _RegisterQuanity - 1
+
+                    If _CommandType = ModbusCommands.ForceMultipleCoils Then
+                        ' Coils are packed eight to a byte, the first coil in the lowest bit, and
+                        ' any value but 0 turns a coil on.
+                        If _WriteData(Counter1) <> 0 Then RawPacket(Counter1 \ 8 + 7) = RawPacket(Counter1 \ 8 + 7) Or CByte(1 << (Counter1 Mod 8))
+                        Continue For
+                    End If
 
                     negative = _WriteData(Counter1) < 0
                     If negative Then _WriteData(Counter1) += 65536
@@ -290,7 +298,6 @@ Public Class ModbusASCII
 
         'The procedures in this sub are described in detail in documentation!!!!!!!!
 
-        Const HOLDON As Double = 1 'seconds
         Const BROADCASTDELAY As Double = 0.2 ' seconds
 
         Dim ByteCount As Integer = -1 'Number of (Response) packet bytes from Modbus slave device
@@ -308,7 +315,7 @@ Public Class ModbusASCII
             ' address 0.
             _TransactionSuccess = 0
         Else
-            MaxResponseWaitTime = HOLDON
+            MaxResponseWaitTime = _ResponseTimeout
         End If
 
         ReDim _ReceivedPacket(0) 'Resize Modbus slave response data packet
@@ -394,7 +401,7 @@ Public Class ModbusASCII
             Exit Sub
         End If
 
-        If _ReceivedPacket(_ReceivedPacket.Length - 2) <> 13 And _ReceivedPacket(_ReceivedPacket.Length - 1) <> 10 Then
+        If _ReceivedPacket(_ReceivedPacket.Length - 2) <> 13 Or _ReceivedPacket(_ReceivedPacket.Length - 1) <> 10 Then
             _TransactionSuccess = 5
             Exit Sub
         End If

@@ -72,7 +72,7 @@ Public Class ModbusTCP
 
         'The procedures in this sub are described in detail in documentation!!!!!!!!
 
-        Dim Byte5 As Byte
+        Dim Byte5 As Integer
 
         'Define length of the packet. Byte 5 holds the number of bytes which follow it,
         'up to and including the last data byte of the corresponding message.
@@ -85,13 +85,12 @@ Public Class ModbusTCP
                 'See comments in ModbusASCII when defining Modbus packet length
                 Byte5 = 11
 
-            ' Multiple writes add a byte count at 12 and 2N data bytes, ending at 12 + 2N. Example
-            ' N = 3: Byte5 is 18, giving 19 bytes. As a Byte, Byte5 limits _RegisterQuanity to
-            ' 121.
+            ' Multiple writes add a byte count at 12 and D data bytes, 2 a register or 1 for each
+            ' 8 coils, ending at 12 + D. Example, three registers: Byte5 is 18, giving 19 bytes.
             Case ModbusCommands.ForceMultipleCoils, ModbusCommands.PresetMultipleRegister
 
                 'See comments in ModbusASCII when defining the Modbus packet length
-                Byte5 = 12 + (2 * _RegisterQuanity)
+                Byte5 = 12 + If(_CommandType = ModbusCommands.ForceMultipleCoils, (_RegisterQuanity + 7) \ 8, 2 * _RegisterQuanity)
 
         End Select
 
@@ -127,7 +126,7 @@ Public Class ModbusTCP
         'so no need for error packet, etc
         _TransmittedPacket(5) = CByte(Byte5 - 5) 'MB end address minus TCP header information (bytes 0-5 inclusisve)
         ' The length above counts this address byte through index Byte5, so Byte5 - 5 bytes, for
-        ' example 6 for fixed frames. It is at most 250, hence the zero high byte.
+        ' example 6 for fixed frames. It stays under 256, hence the zero high byte.
         _TransmittedPacket(6) = System.Convert.ToByte(_Address) 'Modbus address is immediately after the MbTcp "packet length"
 
         'Function code - immediately after mobus address
@@ -163,10 +162,18 @@ Public Class ModbusTCP
                 _TransmittedPacket(9) = System.Convert.ToByte(_Register - ((_Register \ 256) * 256))
                 _TransmittedPacket(10) = System.Convert.ToByte(_RegisterQuanity \ 256)
                 _TransmittedPacket(11) = System.Convert.ToByte(_RegisterQuanity - ((_RegisterQuanity \ 256) * 256))
-                _TransmittedPacket(12) = System.Convert.ToByte(_RegisterQuanity * 2)
+                _TransmittedPacket(12) = System.Convert.ToByte(Byte5 - 12)
 
                 Dim negative As Boolean
                 For cnt As Integer = 0 To _RegisterQuanity - 1
+
+                    If _CommandType = ModbusCommands.ForceMultipleCoils Then
+                        ' Coils are packed eight to a byte, the first coil in the lowest bit, and
+                        ' any value but 0 turns a coil on. Each data byte starts from 0.
+                        If cnt Mod 8 = 0 Then _TransmittedPacket(cnt \ 8 + 13) = 0
+                        If _WriteData(cnt) <> 0 Then _TransmittedPacket(cnt \ 8 + 13) = _TransmittedPacket(cnt \ 8 + 13) Or CByte(1 << (cnt Mod 8))
+                        Continue For
+                    End If
 
                     negative = _WriteData(cnt) < 0
                     If negative Then _WriteData(cnt) += 65536

@@ -1,7 +1,7 @@
 ''' <summary>
-''' Both masters against the Modbus slave stand-in that stubs/run starts: unit 1, coils with odd
-''' addresses on, each register holding its own address. Over ASCII it answers on COM1 in the run
-''' folder. Each test keeps to registers of its own.
+''' Both masters against the Modbus slave stand-in that stubs/run starts: unit 1 (and unit 3, slow),
+''' coils with odd addresses on, each register holding its own address. Over ASCII it answers on
+''' COM1 in the run folder. Each test keeps to registers and coils of its own.
 ''' </summary>
 Public Class ModbusTests
 
@@ -44,6 +44,30 @@ Public Class ModbusTests
         Assert.Equal({7, -8, 9}, ReadBack(Master, 3))
     End Sub
 
+    <Fact>
+    Public Sub AsciiPresetsSixtyRegistersInOneWrite()
+        Dim Master As Modbus = Connect("ASCII", ModbusCommands.PresetMultipleRegister, 40)
+        Dim Values As Integer() = Enumerable.Range(1000, 60).ToArray()
+        Master.RegisterQuanity = 60
+        Master.WriteData = Values
+        Master.ProcessModbusMessage()
+        Assert.Equal(0, Master.TransactionSuccess)
+        Assert.Equal(Values, ReadBack(Master, 60))
+    End Sub
+
+    <Theory, InlineData("TCP", 20), InlineData("ASCII", 40)>
+    Public Sub ForcesSeveralCoilsPackedEightToAByte(ByVal Transport As String, ByVal Coil As Integer)
+        Dim Master As Modbus = Connect(Transport, ModbusCommands.ForceMultipleCoils, Coil)
+        Master.RegisterQuanity = 10
+        Master.WriteData = {1, 0, 0, 1, 1, 0, 0, 0, 1, &HFF00}
+        Master.ProcessModbusMessage()
+        Assert.Equal(0, Master.TransactionSuccess)
+        Assert.Equal(10, Master.WriteResponse)
+        Master.CommandType = ModbusCommands.ReadCoilStatus
+        Master.ProcessModbusMessage()
+        Assert.Equal({&H19, &H3}, Master.ReadData)
+    End Sub
+
     <Theory, InlineData("TCP"), InlineData("ASCII")>
     Public Sub DiagnosticEchoesItsData(ByVal Transport As String)
         Dim Master As Modbus = Connect(Transport, ModbusCommands.Diagnostic, 0)
@@ -76,8 +100,19 @@ Public Class ModbusTests
     End Sub
 
     <Fact>
+    Public Sub AsciiWaitsForASlowUnitUpToItsResponseTimeout()
+        Dim Master As Modbus = Connect("ASCII", ModbusCommands.ReadHoldingRegisters, 13)
+        CType(Master, ModbusASCII).ResponseTimeout = 3
+        Master.Address = 3
+        Master.RegisterQuanity = 1
+        Master.ProcessModbusMessage()
+        Assert.Equal(0, Master.TransactionSuccess)
+        Assert.Equal({13}, Master.ReadData)
+    End Sub
+
+    <Fact>
     Public Sub AsciiBroadcastIsCarriedOutWithoutAReply()
-        Dim Master As Modbus = Connect("ASCII", ModbusCommands.PresetSingleRegister, 40)
+        Dim Master As Modbus = Connect("ASCII", ModbusCommands.PresetSingleRegister, 39)
         Master.Address = 0
         Master.WriteData = {5}
         Master.ProcessModbusMessage()

@@ -3,7 +3,8 @@
 ' and Modbus ASCII on 127.0.0.1:5020, a plain byte stream that socat bridges to a pseudo-terminal.
 ' Function codes 1 to 6, 8, 15 and 16; an address outside the table gets exception 02, an unknown
 ' function exception 01. A request for another unit, or with a bad LRC, gets no reply; a
-' broadcast (unit 0) is carried out without a reply.
+' broadcast (unit 0) is carried out without a reply. Unit 3 is a slow device on the same table:
+' it answers only after 1.5 s.
 Imports System.Net
 Imports System.Net.Sockets
 Imports System.Threading
@@ -11,6 +12,7 @@ Imports System.Threading
 Module ModbusSlave
 
     Const UnitAddress As Byte = 1
+    Const SlowUnitAddress As Byte = 3
     Const TableSize As Integer = 100
 
     Private Coils(TableSize - 1) As Boolean
@@ -126,7 +128,8 @@ Module ModbusSlave
     ''' </summary>
     Private Function Answer(ByVal Unit As Byte, ByVal Pdu As Byte()) As Byte()
 
-        If Unit <> UnitAddress And Unit <> 0 Then Return Nothing
+        If Unit <> UnitAddress And Unit <> SlowUnitAddress And Unit <> 0 Then Return Nothing
+        If Unit = SlowUnitAddress Then Thread.Sleep(1500)
         If Pdu.Length < 5 Then Return Nothing
 
         Dim Func As Byte = Pdu(0)
