@@ -72,32 +72,33 @@ Public Class ModbusTCP
 
         'The procedures in this sub are described in detail in documentation!!!!!!!!
 
-        Dim Byte5 As Integer
+        Dim LastByteIndex As Integer
 
         'Define length of the packet. Byte 5 holds the number of bytes which follow it,
         'up to and including the last data byte of the corresponding message.
         Select Case _CommandType
-            ' Byte5 is the index of the last byte. Fixed frames are the 6 header bytes, address,
-            ' function and four data bytes, so indices 0 to 11.
+            ' Fixed frames are the 6 header bytes, address, function and four data bytes, so
+            ' indices 0 to 11.
             Case                   _
                 ModbusCommands.ReadCoilStatus To ModbusCommands.ForceSingleRegister, ModbusCommands.Diagnostic
 
                 'See comments in ModbusASCII when defining Modbus packet length
-                Byte5 = 11
+                LastByteIndex = 11
 
             ' Multiple writes add a byte count at 12 and D data bytes, 2 a register or 1 for each
-            ' 8 coils, ending at 12 + D. Example, three registers: Byte5 is 18, giving 19 bytes.
+            ' 8 coils, ending at 12 + D. Example, three registers: LastByteIndex is 18, giving 19
+            ' bytes.
             Case ModbusCommands.ForceMultipleCoils, ModbusCommands.PresetMultipleRegister
 
                 'See comments in ModbusASCII when defining the Modbus packet length
-                Byte5 = 12 + If(_CommandType = ModbusCommands.ForceMultipleCoils, (_RegisterQuanity + 7) \ 8, 2 * _RegisterQuanity)
+                LastByteIndex = 12 + If(_CommandType = ModbusCommands.ForceMultipleCoils, (_RegisterQuanity + 7) \ 8, 2 * _RegisterQuanity)
 
         End Select
 
-        ' Every index up to Byte5 is rewritten below, so Preserve carries no old bytes into the
-        ' frame. A command matching neither Case leaves Byte5 at 0, and the writes past index 0
-        ' throw.
-        ReDim Preserve _TransmittedPacket(Byte5)
+        ' Every index up to LastByteIndex is rewritten below, so Preserve carries no old bytes into
+        ' the frame. A command matching neither Case leaves LastByteIndex at 0, and the writes past
+        ' index 0 throw.
+        ReDim Preserve _TransmittedPacket(LastByteIndex)
 
         'Transaction identifier high byte
         _TransmittedPacket(0) = 0
@@ -124,9 +125,10 @@ Public Class ModbusTCP
 
         'TCP/IP has inbuilt error checking - refer to TCP/IP protocol
         'so no need for error packet, etc
-        _TransmittedPacket(5) = CByte(Byte5 - 5) 'MB end address minus TCP header information (bytes 0-5 inclusisve)
-        ' The length above counts this address byte through index Byte5, so Byte5 - 5 bytes, for
-        ' example 6 for fixed frames. It stays under 256, hence the zero high byte.
+        _TransmittedPacket(5) = CByte(LastByteIndex - 5) 'MB end address minus TCP header information (bytes 0-5 inclusisve)
+        ' The length above counts this address byte through index LastByteIndex, so
+        ' LastByteIndex - 5 bytes, for example 6 for fixed frames. It stays under 256, hence the
+        ' zero high byte.
         _TransmittedPacket(6) = System.Convert.ToByte(_Address) 'Modbus address is immediately after the MbTcp "packet length"
 
         'Function code - immediately after mobus address
@@ -162,7 +164,7 @@ Public Class ModbusTCP
                 _TransmittedPacket(9) = System.Convert.ToByte(_Register - ((_Register \ 256) * 256))
                 _TransmittedPacket(10) = System.Convert.ToByte(_RegisterQuanity \ 256)
                 _TransmittedPacket(11) = System.Convert.ToByte(_RegisterQuanity - ((_RegisterQuanity \ 256) * 256))
-                _TransmittedPacket(12) = System.Convert.ToByte(Byte5 - 12)
+                _TransmittedPacket(12) = System.Convert.ToByte(LastByteIndex - 12)
 
                 Dim negative As Boolean
                 For cnt As Integer = 0 To _RegisterQuanity - 1
@@ -207,8 +209,7 @@ Public Class ModbusTCP
         'The procedures in this sub are described in detail in documentation!!!!!!!!
 
         Dim CurrentTime As Double
-        Dim StartWaitTime As Double
-        Dim MbTcpResponseTimeout As Double
+        Dim ResponseDeadline As Double
 
         'Function Used to read data from Modbus slave device via LAN
         Dim ByteLen As Integer
@@ -226,9 +227,6 @@ Public Class ModbusTCP
         'Set all counters etc to zero before receiving data packet
         ByteLen = -1
         TcpByteCnt = 0
-
-        'Set Modbus slave response time out to MbTcpTimeout
-        MbTcpResponseTimeout = _MbTcpTimeout
 
         'Resize Modbus slave response data packet
         ByteTcp = -1
@@ -277,12 +275,12 @@ Public Class ModbusTCP
 
                 'Wait for response & time out if it does not occur
 
-                StartWaitTime = GetCurrentTime(CurrentTime) + MbTcpResponseTimeout
+                ResponseDeadline = GetCurrentTime(CurrentTime) + _MbTcpTimeout
                 ' One byte per Read means TcpByteCnt reaches exactly 6 before ByteLen is set, so
                 ' reading never goes past the frame. A length field of 0 ends the loop at 6 bytes,
                 ' and decoding then rejects the reply as too short. If the peer closes, Read
                 ' returns 0 and the loop spins until the deadline, giving result 1.
-                Do While GetCurrentTime(CurrentTime) < StartWaitTime And Not (TcpByteCnt = ByteLen)
+                Do While GetCurrentTime(CurrentTime) < ResponseDeadline And Not (TcpByteCnt = ByteLen)
 
                     'Use a do loop to continually read stream until data
                     'has been put into the array - a count with CounterInt
@@ -370,8 +368,8 @@ Public Class ModbusTCP
         Dim counter As Integer
         Dim ReadDataCounter As Integer
         Dim FirstReadDataByte As Integer
-        Dim ByteReadCount As Integer
-        Dim ByteCountModb As Integer
+        Dim LastStatusDataByte As Integer
+        Dim LastRegisterDataByte As Integer
 
         'Redim _ReadData to default ByteListenError
         ReDim _ReadData(0)
@@ -385,32 +383,31 @@ Public Class ModbusTCP
         End If
 
         'Check address
-        If _ReceivedPacket(6) <> _Address Then
+        If _ReceivedPacket(ByteLocation.AddressByte) <> _Address Then
             _TransactionSuccess = 4
             Exit Sub
         End If
 
         'Check function field
-        If ((_ReceivedPacket(7) And &H80) = 0) Then
+        If ((_ReceivedPacket(ByteLocation.CommandByte) And &H80) = 0) Then
 
             'Normal (no exception) response - proceed with decoding data
-            Select Case _ReceivedPacket(7)
+            Select Case _ReceivedPacket(ByteLocation.CommandByte)
 
                 Case ModbusCommands.ReadCoilStatus, ModbusCommands.ReadInputStatus
                     'Load data into readdata variable & ensure array is sufficiently
                     'large to accommodate data
 
-                    FirstReadDataByte = 9
-                    ' ByteReadCount is the last data index, not a count. Example: a byte count of
-                    ' 2 gives indices 9 and 10.
-                    ByteReadCount = _ReceivedPacket(ByteLocation.ReadDataByteCount) + ByteLocation.FirstReadDataByte - 1
+                    FirstReadDataByte = ByteLocation.FirstReadDataByte
+                    ' Example: a byte count of 2 gives data indices 9 and 10.
+                    LastStatusDataByte = _ReceivedPacket(ByteLocation.ReadDataByteCount) + ByteLocation.FirstReadDataByte - 1
 
-                    If ByteReadCount > UBound(_ReceivedPacket) Then
+                    If LastStatusDataByte > UBound(_ReceivedPacket) Then
                         _TransactionSuccess = 5
                         Exit Sub
                     End If
 
-                    For ReadDataCounter = FirstReadDataByte To ByteReadCount
+                    For ReadDataCounter = FirstReadDataByte To LastStatusDataByte
 
                         ReDim Preserve _ReadData(counter)
                         _ReadData(counter) = _ReceivedPacket(ReadDataCounter)
@@ -422,18 +419,18 @@ Public Class ModbusTCP
                     'Load data into readdata variable & ensure array is sufficiently
                     'large to accommodate data
 
-                    FirstReadDataByte = 9
-                    ByteCountModb = System.Convert.ToInt16(_ReceivedPacket(ByteLocation.ReadDataByteCount)) + ByteLocation.FirstReadDataByte - 1
+                    FirstReadDataByte = ByteLocation.FirstReadDataByte
+                    LastRegisterDataByte = System.Convert.ToInt16(_ReceivedPacket(ByteLocation.ReadDataByteCount)) + ByteLocation.FirstReadDataByte - 1
 
                     ' An odd byte count is rounded up to whole registers. Example: a count of 3
                     ' gives a last index of 11, but the loop also reads 12, so index 12 must
                     ' exist.
-                    If FirstReadDataByte + ((ByteCountModb - FirstReadDataByte + 2) \ 2) * 2 - 1 > UBound(_ReceivedPacket) Then
+                    If FirstReadDataByte + ((LastRegisterDataByte - FirstReadDataByte + 2) \ 2) * 2 - 1 > UBound(_ReceivedPacket) Then
                         _TransactionSuccess = 5
                         Exit Sub
                     End If
 
-                    For ReadDataCounter = FirstReadDataByte To ByteCountModb Step 2
+                    For ReadDataCounter = FirstReadDataByte To LastRegisterDataByte Step 2
 
                         ReDim Preserve _ReadData(counter)
                         ' The big-endian word is read as signed 16-bit, so FF FE is stored as -2.
@@ -452,7 +449,7 @@ Public Class ModbusTCP
                         Exit Sub
                     End If
                     ' Single writes echo the value written, returned signed.
-                    _WriteResponse = CInt(_ReceivedPacket(ByteLocation.WriteDataByteHigh) * 256 + _ReceivedPacket(ByteLocation.WriteDataByteLow))
+                    _WriteResponse = _ReceivedPacket(ByteLocation.WriteDataByteHigh) * 256 + _ReceivedPacket(ByteLocation.WriteDataByteLow)
 
                     If _WriteResponse > 32767 Then
                         _WriteResponse -= 65536
@@ -465,7 +462,7 @@ Public Class ModbusTCP
                         Exit Sub
                     End If
                     ' Bytes 10-11 hold the quantity written, kept unsigned.
-                    _WriteResponse = CInt(_ReceivedPacket(ByteLocation.WriteDataByteHigh) * 256 + _ReceivedPacket(ByteLocation.WriteDataByteLow))
+                    _WriteResponse = _ReceivedPacket(ByteLocation.WriteDataByteHigh) * 256 + _ReceivedPacket(ByteLocation.WriteDataByteLow)
 
                 Case ModbusCommands.Diagnostic
                     'Load response for diagnostics
@@ -474,7 +471,7 @@ Public Class ModbusTCP
                         Exit Sub
                     End If
                     ' The echoed diagnostic data word is kept unsigned.
-                    _DiagnosticResponse = CInt(_ReceivedPacket(ByteLocation.WriteDataByteHigh) * 256 + _ReceivedPacket(ByteLocation.WriteDataByteLow))
+                    _DiagnosticResponse = _ReceivedPacket(ByteLocation.WriteDataByteHigh) * 256 + _ReceivedPacket(ByteLocation.WriteDataByteLow)
 
             End Select
 
