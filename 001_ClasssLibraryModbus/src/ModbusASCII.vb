@@ -451,10 +451,10 @@ Public Class ModbusASCII
         End If
 
         'Check function field
-        If ((RawPacket(1) And &H80) = 0) Then
+        If ((RawPacket(ByteLocation.CommandByte) And &H80) = 0) Then
 
             'Normal (no exception) response - proceed with decoding data
-            Select Case RawPacket(1)
+            Select Case RawPacket(ByteLocation.CommandByte)
 
                 ' The Select uses the function code from the reply, not _CommandType.
                 Case ModbusCommands.ReadCoilStatus, ModbusCommands.ReadInputStatus
@@ -508,7 +508,7 @@ Public Class ModbusASCII
                         Exit Sub
                     End If
                     ' Single writes echo the value written, returned signed like register reads.
-                    _WriteResponse = CInt(RawPacket(ByteLocation.WriteDataByteHigh) * 256 + RawPacket(ByteLocation.WriteDataByteLow))
+                    _WriteResponse = RawPacket(ByteLocation.WriteDataByteHigh) * 256 + RawPacket(ByteLocation.WriteDataByteLow)
                     If _WriteResponse > 32767 Then
                         _WriteResponse -= 65536
                     End If
@@ -520,7 +520,7 @@ Public Class ModbusASCII
                         Exit Sub
                     End If
                     ' For multiple writes, bytes 4-5 hold the quantity written, kept unsigned.
-                    _WriteResponse = CInt(RawPacket(ByteLocation.WriteDataByteHigh) * 256 + RawPacket(ByteLocation.WriteDataByteLow))
+                    _WriteResponse = RawPacket(ByteLocation.WriteDataByteHigh) * 256 + RawPacket(ByteLocation.WriteDataByteLow)
 
                 Case ModbusCommands.Diagnostic
                     'Load response for diagnostics
@@ -577,19 +577,16 @@ Public Class ModbusASCII
 
         'The procedures in this Function are described in detail in documentation!!!!!!!!
 
-        Dim TempChar As Byte
         Dim ConvertCharacter As String
 
         Select Case BytePosition
 
             Case 0 'High (left) byte
-                TempChar = character
-                ConvertCharacter = HexByte(TempChar)
+                ConvertCharacter = HexByte(character)
                 Return (Asc(Mid(ConvertCharacter, 1, 1)))
 
             Case 1 'Low (right) byte
-                TempChar = character
-                ConvertCharacter = HexByte(TempChar)
+                ConvertCharacter = HexByte(character)
                 Return (Asc(Mid(ConvertCharacter, 2, 1)))
 
         End Select
@@ -605,38 +602,28 @@ Public Class ModbusASCII
 
         'The procedures in this Function are described in detail in documentation!!!!!!!!
 
-        Dim TempInt As Byte
-        Dim TempChar As Byte
         Dim ConvertCharacter As String
 
         Select Case BytePosition
 
             Case 0 'High (left) byte
 
-                TempInt = System.Convert.ToByte(character \ 256)
-                TempChar = TempInt
-                ConvertCharacter = HexByte(TempChar)
+                ConvertCharacter = HexByte(System.Convert.ToByte(character \ 256))
                 Return (Asc(Mid(ConvertCharacter, 1, 1)))
 
             Case 1 'Low (right) byte
 
-                TempInt = System.Convert.ToByte(character \ 256)
-                TempChar = TempInt
-                ConvertCharacter = HexByte(TempChar)
+                ConvertCharacter = HexByte(System.Convert.ToByte(character \ 256))
                 Return (Asc(Mid(ConvertCharacter, 2, 1)))
 
             Case 2 'High (left) byte
 
-                TempInt = System.Convert.ToByte(character - ((character \ 256) * 256))
-                TempChar = TempInt
-                ConvertCharacter = HexByte(TempChar)
+                ConvertCharacter = HexByte(System.Convert.ToByte(character - ((character \ 256) * 256)))
                 Return (Asc(Mid(ConvertCharacter, 1, 1)))
 
             Case 3 'Low (right) byte
 
-                TempInt = System.Convert.ToByte(character - ((character \ 256) * 256))
-                TempChar = TempInt
-                ConvertCharacter = HexByte(TempChar)
+                ConvertCharacter = HexByte(System.Convert.ToByte(character - ((character \ 256) * 256)))
                 Return (Asc(Mid(ConvertCharacter, 2, 1)))
 
         End Select
@@ -651,7 +638,7 @@ Public Class ModbusASCII
 
         'The procedures in this Function are described in detail in documentation!!!!!!!!
 
-        Dim TempString As String = System.Convert.ToString(Hex(character))
+        Dim TempString As String = Hex(character)
         If Len(TempString) <> 2 Then TempString = "0" & TempString
         Return TempString
 
